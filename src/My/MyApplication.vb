@@ -1,0 +1,35 @@
+Namespace My
+
+    ' The start of the program: the application framework opens Form1 as the main window.
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.MLT2_VB.Form1
+        End Sub
+
+    End Class
+
+End Namespace
+
+Namespace My
+
+    ' Application.Designer.vb declares a class My.Application, which hides the compiler's
+    ' My.Application property; the compiler's start calls My.Application.Run, so the class hands
+    ' that call on to the application object.
+    Partial Friend Class Application
+
+        Friend Shared Sub Run(ByVal args As String())
+            MyProject.Application.Run(args)
+        End Sub
+
+    End Class
+
+End Namespace
