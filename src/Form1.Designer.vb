@@ -858,6 +858,9 @@ Partial Class Form1
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
+        ' Under Mono the grid's new-row placeholder is a real row of GlobalsBindingSource, which the
+        ' bound boxes would then show; this hidden page never adds rows.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LabelsizeDataGridViewTextBoxColumn, Me.XOffsetDataGridViewTextBoxColumn, Me.YOffsetDataGridViewTextBoxColumn, Me.PrintertypeDataGridViewTextBoxColumn, Me.ConfidenceDataGridViewTextBoxColumn, Me.MOEDataGridViewTextBoxColumn, Me.EstimateDataGridViewTextBoxColumn, Me.OversampleDataGridViewTextBoxColumn, Me.StrategyDataGridViewTextBoxColumn, Me.SampleSizeDataGridViewTextBoxColumn, Me.CurrrentBinDataGridViewTextBoxColumn, Me.CurrentUserDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.GlobalsBindingSource

@@ -74,6 +74,8 @@ Public Class Form7_B2F_Reconciliation
         Dim posY As Integer = rectTitle.Bottom
 
         Dim PrintPageWidth As Integer = PrintDocument1.PrinterSettings.DefaultPageSettings.PrintableArea.Width
+        ' Mono leaves PrintableArea empty; the page's width stands in for it there.
+        If PrintPageWidth = 0 Then PrintPageWidth = e.PageBounds.Width
         ' Fits the grid's pixel width into the printable width. Example: a printable width of 1000
         ' and a grid width of 1056 give about 0.947.
         Dim sizeMultiplier As Single = PrintPageWidth / DataGridView1.Width

@@ -70,6 +70,8 @@ Public Class Form8_F2B_Reconciliation
 
         Dim iDataStart2 As Integer
         iDataStart2 = CInt(PrintDocument1.PrinterSettings.DefaultPageSettings.PrintableArea.Width())
+        ' Mono leaves PrintableArea empty; the page's width stands in for it there.
+        If iDataStart2 = 0 Then iDataStart2 = e.PageBounds.Width
 
         ' Only the x axis is scaled, so the grid's screen width fills the printable width, and the
         ' 100 offset is scaled too. For example, 1050 printable over a 1065 grid gives 0.986. Row
@@ -107,8 +109,8 @@ Public Class Form8_F2B_Reconciliation
         'This for loop handles the data rows in the datagridview
         For Me.whRow = Me.whRow To DataGridView1.RowCount - 1
 
-            ' The loop counter is the field itself, so after Exit For it still holds this row's
-            ' index for the next page.
+            ' The loop counter is the field itself; before Exit For it steps past the row just
+            ' drawn, so the next page starts with the first row not yet printed.
             Dim row As DataGridViewRow = DataGridView1.Rows(Me.whRow)
 
             'There's a better way of sorting out rows on the next page and columns
@@ -143,11 +145,12 @@ Public Class Form8_F2B_Reconciliation
             'and move down the Y position by the height of this row
             iPosY += row.Height
 
-            If iPosY > e.MarginBounds.Bottom Then
+            If iPosY > e.MarginBounds.Bottom AndAlso Me.whRow < DataGridView1.RowCount - 1 Then
                 ' This raises PrintPage again. That call redraws the title and header and resumes
                 ' from whRow.
                 e.HasMorePages = True
                 iPosY = 20
+                Me.whRow = Me.whRow + 1
                 Exit For
             End If
 
