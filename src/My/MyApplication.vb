@@ -15,6 +15,14 @@ Namespace My
             Me.MainForm = Global.MLT2_VB.Form1
         End Sub
 
+        ' Mono draws no text in a Popup-style label (Form1's Label6, the default printer) with the
+        ' newer text rendering, so the program keeps GDI+ text rendering.
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
     End Class
 
 End Namespace
