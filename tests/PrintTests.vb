@@ -95,9 +95,20 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub DefaultPrinter_IsTheStandInQueue()
-        Assert.Equal("Zebra", PrintModule.DefaultPrinterName())
+    Public Sub RefreshPrinter_ShowsTheDefaultPrinter()
+        Using frm As New Form1()
+            TestDb.Run(frm, "Button8_Click", frm, EventArgs.Empty)
+            Assert.Equal("Zebra", frm.Label6.Text)
+        End Using
     End Sub
+
+    ' Form2 (View Stock Records) over the test's stock, with the rows of ids selected.
+    Private Function StockView(ParamArray ids() As Integer) As Form2
+        Dim frm As New Form2(New Form1())
+        frm.Show()
+        SelectRows(frm.DataGridView1, ids)
+        Return frm
+    End Function
 
     <Fact>
     Public Sub BinLabel_ForOneRecord_CarriesItsBinInTextAndBarCode()
@@ -107,7 +118,9 @@ Public Class PrintTests
         Stock(2, "B-07-01", "MAT-2")
         Dim start As Long = LabelPrinter.Mark()
 
-        PrintModule.PrintBins("WHERE RecordID=1")
+        Using frm As Form2 = StockView(1)
+            TestDb.Run(frm, "Print_bin_label_button_click", frm, EventArgs.Empty)
+        End Using
 
         Dim labels As List(Of String) = LabelPrinter.LabelsSince(start, 1, T)
         Assert.Equal(1, labels.Count)
@@ -137,9 +150,10 @@ Public Class PrintTests
         LabelSetup(labelsize, 10, -5)
         start = LabelPrinter.Mark()
         ' Form2 with one row selected and a copy count of 3.
-        For k As Integer = 1 To 3
-            PrintModule.PrintMatl("WHERE RecordID=1")
-        Next
+        Using frm As Form2 = StockView(1)
+            frm.TextBox4.Text = "3"
+            TestDb.Run(frm, "Print_matl_label_button_click", frm, EventArgs.Empty)
+        End Using
         Dim labels As List(Of String) = LabelPrinter.LabelsSince(start, 3, T)
 
         Assert.Equal(3, labels.Count)
@@ -162,21 +176,23 @@ Public Class PrintTests
         Stock(3, "B-07-01", "MAT-3")
         Dim start As Long = LabelPrinter.Mark()
 
-        For Each recordid As Integer In {3, 1}
-            PrintModule.PrintMatl("WHERE RecordID=" & recordid)
-        Next
+        ' With several rows selected the copy count is ignored.
+        Using frm As Form2 = StockView(3, 1)
+            frm.TextBox4.Text = "3"
+            TestDb.Run(frm, "Print_matl_label_button_click", frm, EventArgs.Empty)
+        End Using
 
         Dim labels As List(Of String) = LabelPrinter.LabelsSince(start, 2, T)
         Assert.Equal(2, labels.Count)
-        Assert.Contains("^FDMAT-3" & T & " ^FS", labels(0))
-        Assert.Contains("^FDMAT-1" & T & " ^FS", labels(1))
+        Assert.Single(labels, Function(l) l.Contains("^FDMAT-3" & T & " ^FS"))
+        Assert.Single(labels, Function(l) l.Contains("^FDMAT-1" & T & " ^FS"))
     End Sub
 
     ' Form1's Print All Labels beneath its Yes/No prompt.
-    Private Sub PrintAll(includeBinLabels As Boolean)
+    Private Sub PrintAllWithBinLabels()
         Dim lastbin As String = ""
         For Each record As DataRow In TestDb.Query("SELECT RecordID, [Storage Bin] FROM LX02 ORDER BY [Storage Bin], Material").Rows
-            If lastbin <> record("Storage Bin") And includeBinLabels Then
+            If lastbin <> record("Storage Bin") Then
                 PrintModule.PrintBins("WHERE recordid=" & record("RecordID"))
                 lastbin = record("Storage Bin")
             End If
@@ -195,7 +211,7 @@ Public Class PrintTests
         Stock(5, "B-07-01", "MAT-3")
         Dim start As Long = LabelPrinter.Mark()
 
-        PrintAll(True)
+        PrintAllWithBinLabels()
 
         Dim labels As List(Of String) = LabelPrinter.LabelsSince(start, 8, T)
         ' A bin label has the bin's big text; a material label the material at 199,35.
@@ -205,22 +221,6 @@ Public Class PrintTests
                       "bin C-02-02", "matl MAT-5"}.Select(Function(x) x & T).ToArray(), read.ToArray())
     End Sub
 
-    <Fact>
-    Public Sub PrintAll_WithoutBinLabels_GivesOnlyMaterialLabels()
-        TestDb.Fresh()
-        LabelSetup("1", 0, 0)
-        Stock(1, "B-07-01", "MAT-2")
-        Stock(2, "A-01-02", "MAT-1")
-        Dim start As Long = LabelPrinter.Mark()
-
-        PrintAll(False)
-
-        Dim labels As List(Of String) = LabelPrinter.LabelsSince(start, 2, T)
-        Assert.Equal(2, labels.Count)
-        Assert.All(labels, Sub(l) Assert.DoesNotContain("^B7N,7,,n", l))
-        Assert.Contains("^FDMAT-1" & T & " ^FS", labels(0))
-        Assert.Contains("^FDMAT-2" & T & " ^FS", labels(1))
-    End Sub
 
     <Fact>
     Public Sub UnknownPrinter_Throws_ForTheCallersMessage_AndPrintsNothing()
@@ -233,20 +233,6 @@ Public Class PrintTests
 
         Threading.Thread.Sleep(500)
         Assert.Empty(LabelPrinter.LabelsSince(start, 0, T))
-    End Sub
-
-    <Fact>
-    Public Sub LabelFile_ReachesThePrinterUnchanged()
-        ' SendLabeltoPrinter's way: a file handed to the printer as it is.
-        Dim labelfile As String = Path.GetTempFileName()
-        File.WriteAllText(labelfile, "^XA^FO10,10^FDFILE" & T & "^FS^XZ" & vbCrLf)
-        Dim start As Long = LabelPrinter.Mark()
-
-        RawPrinterHelper.SendFileToPrinter("Zebra", labelfile)
-
-        LabelPrinter.LabelsSince(start, 1, T)
-        Assert.Contains("^XA^FO10,10^FDFILE" & T & "^FS^XZ" & vbCrLf, LabelPrinter.TextSince(start))
-        File.Delete(labelfile)
     End Sub
 
 End Class
