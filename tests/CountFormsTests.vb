@@ -13,10 +13,6 @@ Public Class CountFormsTests
                ss.PadRight(1) & wbs.PadRight(25) & sloc.PadRight(4)
     End Function
 
-    Private Shared Function Box(frm As Form, name As String) As TextBox
-        Return CType(frm.Controls.Find(name, True)(0), TextBox)
-    End Function
-
     Private Shared Function Scanned() As DataTable
         Return TestDb.Query("SELECT * FROM Scanned ORDER BY RecordID")
     End Function
@@ -27,20 +23,20 @@ Public Class CountFormsTests
         Dim main As New Form1()
         Dim frm As New Scan_form(main)
 
-        Box(frm, "TextBox_Bin").Text = "01-02-03"
-        Box(frm, "TextBox_Label").Text = LabelCode("1000", "000000000012345678", "BATCH01", "SU0001", "Q", "P-1234.56", "0001")
-        Box(frm, "TextBox_Count").Text = "5"
-        Box(frm, "TextBox_Rmks").Text = " damaged box "
+        frm.TextBox_Bin.Text = "01-02-03"
+        frm.TextBox_Label.Text = LabelCode("1000", "000000000012345678", "BATCH01", "SU0001", "Q", "P-1234.56", "0001")
+        frm.TextBox_Count.Text = "5"
+        frm.TextBox_Rmks.Text = " damaged box "
         Assert.Equal("", frm.SaveScan())
 
         ' the bin stays for the next item; the label, quantity and remarks clear
-        Assert.Equal("01-02-03", Box(frm, "TextBox_Bin").Text)
-        Assert.Equal("", Box(frm, "TextBox_Label").Text)
-        Assert.Equal("", Box(frm, "TextBox_Count").Text)
-        Assert.Equal("", Box(frm, "TextBox_Rmks").Text)
+        Assert.Equal("01-02-03", frm.TextBox_Bin.Text)
+        Assert.Equal("", frm.TextBox_Label.Text)
+        Assert.Equal("", frm.TextBox_Count.Text)
+        Assert.Equal("", frm.TextBox_Rmks.Text)
 
-        Box(frm, "TextBox_Label").Text = LabelCode("1000", "123456789", "BATCH02", "", "", "", "0002")
-        Box(frm, "TextBox_Count").Text = "12"
+        frm.TextBox_Label.Text = LabelCode("1000", "123456789", "BATCH02", "", "", "", "0002")
+        frm.TextBox_Count.Text = "12"
         Assert.Equal("", frm.SaveScan())
 
         Dim rows As DataTable = Scanned()
@@ -71,7 +67,7 @@ Public Class CountFormsTests
         Assert.NotEqual(r("RecordID").ToString, rows.Rows(0)("RecordID").ToString)
 
         ' the main window's Scanned counter was refreshed
-        Assert.Equal("2", Box(main, "TextBox3").Text)
+        Assert.Equal("2", main.TextBox3.Text)
     End Sub
 
     <Fact>
@@ -80,23 +76,23 @@ Public Class CountFormsTests
         Dim frm As New Scan_form(New Form1())
         Dim code As String = LabelCode("1000", "123456789", "BATCH01", "", "", "", "0001")
 
-        Box(frm, "TextBox_Bin").Text = "01-02-03"
-        Box(frm, "TextBox_Label").Text = code.Substring(0, 60)
-        Box(frm, "TextBox_Count").Text = "5"
+        frm.TextBox_Bin.Text = "01-02-03"
+        frm.TextBox_Label.Text = code.Substring(0, 60)
+        frm.TextBox_Count.Text = "5"
         Assert.Equal("Invalid entry. Material label must be 100 characters long.", frm.SaveScan())
 
-        Box(frm, "TextBox_Label").Text = code
-        Box(frm, "TextBox_Count").Text = "2.5"
+        frm.TextBox_Label.Text = code
+        frm.TextBox_Count.Text = "2.5"
         Assert.Equal("Invalid entry. Must be an integer.", frm.SaveScan())
 
-        Box(frm, "TextBox_Bin").Text = ""
-        Box(frm, "TextBox_Count").Text = "2"
+        frm.TextBox_Bin.Text = ""
+        frm.TextBox_Count.Text = "2"
         Assert.Equal("Invalid entry. Bin must not be blank and must be 10 or less characters long.", frm.SaveScan())
 
         ' nothing stored and nothing cleared
         Assert.Equal(0, Scanned().Rows.Count)
-        Assert.Equal(code, Box(frm, "TextBox_Label").Text)
-        Assert.Equal("2", Box(frm, "TextBox_Count").Text)
+        Assert.Equal(code, frm.TextBox_Label.Text)
+        Assert.Equal("2", frm.TextBox_Count.Text)
     End Sub
 
     <Fact>
@@ -105,15 +101,15 @@ Public Class CountFormsTests
         Dim main As New Form1()
         Dim frm As New CountSheetForm(main)
 
-        Box(frm, "TextBox_Count").Text = "7"
-        Box(frm, "TextBox_Material").Text = "123456789"
-        Box(frm, "TextBox_Bin").Text = "A-01"
-        Box(frm, "TextBox_Plant").Text = "1000"
-        Box(frm, "TextBox_SLOC").Text = "0001"
-        Box(frm, "TextBox_Batch").Text = "B1"
-        Box(frm, "TextBox_WBS").Text = "P-1234 "
-        Box(frm, "TextBox_SU").Text = ""
-        Box(frm, "TextBox_Rmks").Text = "from sheet 3"
+        frm.TextBox_Count.Text = "7"
+        frm.TextBox_Material.Text = "123456789"
+        frm.TextBox_Bin.Text = "A-01"
+        frm.TextBox_Plant.Text = "1000"
+        frm.TextBox_SLOC.Text = "0001"
+        frm.TextBox_Batch.Text = "B1"
+        frm.TextBox_WBS.Text = "P-1234 "
+        frm.TextBox_SU.Text = ""
+        frm.TextBox_Rmks.Text = "from sheet 3"
         Assert.Equal("", frm.SaveCount())
 
         Dim rows As DataTable = Scanned()
@@ -131,11 +127,11 @@ Public Class CountFormsTests
         Assert.Equal(Environment.UserName, r("CurrentUser").ToString)
         Assert.NotEqual("", r("scan_timestamp").ToString)
 
-        For Each name As String In {"TextBox_Count", "TextBox_Material", "TextBox_Bin", "TextBox_Plant", "TextBox_SLOC",
-                                    "TextBox_Batch", "TextBox_WBS", "TextBox_SU", "TextBox_Rmks"}
-            Assert.Equal("", Box(frm, name).Text)
+        For Each box As TextBox In {frm.TextBox_Count, frm.TextBox_Material, frm.TextBox_Bin, frm.TextBox_Plant, frm.TextBox_SLOC,
+                                    frm.TextBox_Batch, frm.TextBox_WBS, frm.TextBox_SU, frm.TextBox_Rmks}
+            Assert.Equal("", box.Text)
         Next
-        Assert.Equal("1", Box(main, "TextBox3").Text)
+        Assert.Equal("1", main.TextBox3.Text)
     End Sub
 
     <Fact>
@@ -143,24 +139,24 @@ Public Class CountFormsTests
         TestDb.Fresh()
         Dim frm As New CountSheetForm(New Form1())
 
-        Box(frm, "TextBox_Count").Text = "seven"
-        Box(frm, "TextBox_Material").Text = "123456789"
-        Box(frm, "TextBox_Bin").Text = "A-01"
-        Box(frm, "TextBox_Plant").Text = "1000"
-        Box(frm, "TextBox_SLOC").Text = "0001"
-        Box(frm, "TextBox_Batch").Text = "B1"
+        frm.TextBox_Count.Text = "seven"
+        frm.TextBox_Material.Text = "123456789"
+        frm.TextBox_Bin.Text = "A-01"
+        frm.TextBox_Plant.Text = "1000"
+        frm.TextBox_SLOC.Text = "0001"
+        frm.TextBox_Batch.Text = "B1"
         Assert.Equal("Invalid entry. Must be an integer.", frm.SaveCount())
 
-        Box(frm, "TextBox_Count").Text = "7"
-        Box(frm, "TextBox_Material").Text = "12345"
+        frm.TextBox_Count.Text = "7"
+        frm.TextBox_Material.Text = "12345"
         Assert.Equal("Invalid entry. Material number must be 9 or 18 characters long.", frm.SaveCount())
 
-        Box(frm, "TextBox_Material").Text = "123456789"
-        Box(frm, "TextBox_Batch").Text = "1B"
+        frm.TextBox_Material.Text = "123456789"
+        frm.TextBox_Batch.Text = "1B"
         Assert.Equal("Invalid entry. Batch must not be blank and first character must be alpha.", frm.SaveCount())
 
         Assert.Equal(0, Scanned().Rows.Count)
-        Assert.Equal("7", Box(frm, "TextBox_Count").Text)
+        Assert.Equal("7", frm.TextBox_Count.Text)
     End Sub
 
     <Fact>
