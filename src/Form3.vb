@@ -94,6 +94,10 @@ Public Class Form3
                 ' Attempt to refresh the data...
                 Me.Controls.Clear()
                 InitializeComponent()
+                ' A Mono platform difference: Mono binds the rebuilt grid as soon as it joins the
+                ' shown form, before its BindingSource's EndInit sets the list, so no column finds
+                ' its field and every cell reads empty. A new BindingContext binds it again.
+                DataGridView1.BindingContext = New BindingContext()
                 Form3_Load(e, e)
 
             Else

@@ -48,6 +48,10 @@ Public Class Form5
                 ' clauses again.
                 Me.Controls.Clear()
                 InitializeComponent()
+                ' A Mono platform difference: Mono binds the rebuilt grid as soon as it joins the
+                ' shown form, before its BindingSource's EndInit sets the list, so no column finds
+                ' its field and every cell reads empty. A new BindingContext binds it again.
+                DataGridView1.BindingContext = New BindingContext()
                 ' The sender argument is unused, so passing e twice is harmless.
                 Form5_Load(e, e)
             Else
@@ -117,6 +121,10 @@ Public Class Form5
                     'refresh the datagrid
                     Me.Controls.Clear()
                     InitializeComponent()
+                    ' A Mono platform difference: Mono binds the rebuilt grid as soon as it joins the
+                    ' shown form, before its BindingSource's EndInit sets the list, so no column finds
+                    ' its field and every cell reads empty. A new BindingContext binds it again.
+                    DataGridView1.BindingContext = New BindingContext()
                     Form5_Load(e, e)
                 End If
             Next

@@ -43,6 +43,12 @@ Friend Module ProgramSql
         Return CInt(TestDb.Query("SELECT COUNT(*) FROM " & table).Rows(0)(0))
     End Function
 
+    ''' <summary>What each grid row shows as Material and Storage Bin, as "material bin".</summary>
+    Function Shown(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("MaterialDataGridViewTextBoxColumn").Value & " " &
+                                                                   r.Cells("StorageBinDataGridViewTextBoxColumn").Value)).ToArray()
+    End Function
+
     ''' <summary>Selects the grid rows whose cell 0 (the hidden RecordID) is one of ids.</summary>
     Sub SelectRows(grid As DataGridView, ParamArray ids() As Integer)
         grid.ClearSelection()
@@ -247,8 +253,8 @@ Public Class ViewQueueTests
             Assert.Equal(0, Module1.Queueitem(i.ToString))
         Next
         Dim main As New Form1()
-        Dim frm As New Form3(main)
-        frm.Show()
+        TestDb.Run(main, "Button11_Click", main, EventArgs.Empty)
+        Dim frm As Form3 = Application.OpenForms.OfType(Of Form3).Single()
         Try
             Assert.Equal(5, frm.Samples2BindingSource.Count)
             frm.TextBox1.Text = "MAT-1"
@@ -258,14 +264,19 @@ Public Class ViewQueueTests
             TestDb.Run(frm, "ClearFilterButton_Click", frm, EventArgs.Empty)
 
             SelectRows(frm.DataGridView1, 1, 3)
-            TestDb.Run(frm, "Button1_Click", frm, EventArgs.Empty)
+            frm.Button1.PerformClick()
             Assert.Equal(3, frm.Samples2BindingSource.Count)
+            ' The window rebuilds its grid: it shows the remaining rows, and they can be removed.
+            Assert.Equal({"MAT-100 A-02", "MAT-300 B-07", "MAT-210 A-02"}, Shown(frm.DataGridView1))
+            SelectRows(frm.DataGridView1, 4)
+            frm.Button1.PerformClick()
+            Assert.Equal({"MAT-100 A-02", "MAT-210 A-02"}, Shown(frm.DataGridView1))
         Finally
             frm.Close()
         End Try
-        Assert.Equal("3", main.TextBox2.Text)
+        Assert.Equal("2", main.TextBox2.Text)
         Dim left As DataTable = TestDb.Query("SELECT RecordID FROM Samples2 ORDER BY RecordID")
-        Assert.Equal(New Object() {2L, 4L, 5L}, left.Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
+        Assert.Equal(New Object() {2L, 5L}, left.Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
     End Sub
 
 End Class
@@ -303,8 +314,8 @@ Public Class ViewScannedTests
         Counted("MAT-100", "A-02", 4, DBNull.Value, DBNull.Value)
         Counted("MAT-200", "A-01", 5, DBNull.Value, DBNull.Value)
         Dim main As New Form1()
-        Dim frm As New Form5(main)
-        frm.Show()
+        TestDb.Run(main, "Button18_Click", main, EventArgs.Empty)
+        Dim frm As Form5 = Application.OpenForms.OfType(Of Form5).Single()
         Try
             Assert.Equal(3, frm.ScannedBindingSource.Count)
             frm.TextBox1.Text = "MAT-1"
@@ -315,13 +326,18 @@ Public Class ViewScannedTests
             Assert.Equal(3, frm.ScannedBindingSource.Count)
 
             SelectRows(frm.DataGridView1, 2)
-            TestDb.Run(frm, "Button3_Click", frm, EventArgs.Empty)
+            frm.Button3.PerformClick()
             Assert.Equal(2, frm.ScannedBindingSource.Count)
+            ' The window rebuilds its grid: it shows the remaining rows, and they can be deleted.
+            Assert.Equal({"MAT-100 A-01", "MAT-200 A-01"}, Shown(frm.DataGridView1))
+            SelectRows(frm.DataGridView1, 1)
+            frm.Button3.PerformClick()
+            Assert.Equal({"MAT-200 A-01"}, Shown(frm.DataGridView1))
         Finally
             frm.Close()
         End Try
-        Assert.Equal("2", main.TextBox3.Text)
-        Assert.Equal(New Object() {1L, 3L}, Scanned().Rows.Cast(Of DataRow).Select(Function(r) r("RecordID")).ToArray())
+        Assert.Equal("1", main.TextBox3.Text)
+        Assert.Equal(New Object() {3L}, Scanned().Rows.Cast(Of DataRow).Select(Function(r) r("RecordID")).ToArray())
     End Sub
 
     <Fact>
