@@ -127,6 +127,10 @@ Public Class Form5
                     DataGridView1.BindingContext = New BindingContext()
                     Form5_Load(e, e)
                 End If
+                ' A Mono platform difference: an edit window left to the finalizer clears its owner
+                ' there, and Mono then lays the owner out on the finalizer thread, which can end the
+                ' program. Disposing it here, once its result is read, does that on this thread.
+                frm6.Dispose()
             Next
         Else
             If CountOfRowsSelected > 1 Then

@@ -383,6 +383,37 @@ Public Class ViewScannedTests
     End Sub
 
     <Fact>
+    Public Sub EditSelected_SavesFromTheEditWindowAndDisposesIt()
+        TestDb.Fresh()
+        Counted("123456789", "A-01", 3, DBNull.Value, DBNull.Value)
+        Dim main As New Form1()
+        TestDb.Run(main, "Button18_Click", main, EventArgs.Empty)
+        Dim frm As Form5 = Application.OpenForms.OfType(Of Form5).Single()
+        Dim edit As Form6_edit_scanned = Nothing
+        ' The user in the edit window that Form5 shows modally: a new count, then Save.
+        Dim user As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler user.Tick, Sub()
+                                  edit = Application.OpenForms.OfType(Of Form6_edit_scanned).SingleOrDefault()
+                                  If edit Is Nothing OrElse Not edit.Visible Then Return
+                                  user.Stop()
+                                  edit.TextBox_Count.Text = "7"
+                                  edit.Button1.PerformClick()
+                              End Sub
+        Try
+            SelectRows(frm.DataGridView1, 1)
+            user.Start()
+            frm.Button1.PerformClick()
+            Assert.Equal(7.0, frm.DataGridView1.Rows(0).Cells("QuantityDataGridViewTextBoxColumn").Value)
+        Finally
+            user.Dispose()
+            frm.Close()
+        End Try
+        ' Left to the finalizer, Mono lays its owner out on the finalizer thread, which can end the program.
+        Assert.True(edit.IsDisposed)
+        Assert.Equal(7.0, Scanned().Rows(0)("quantity"))
+    End Sub
+
+    <Fact>
     Public Sub Edit_BlankedStorageUnitAndWbs_BecomeNull()
         TestDb.Fresh()
         Counted("MAT-100", "A-01", 3, "SU-1", "WBS-1")
