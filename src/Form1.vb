@@ -80,6 +80,7 @@ Public Class Form1
 
         Catch ex As Exception
             MsgBox("There was a problem with the global profile from the database. Error message: " & ex.Message)
+            db.Close()
         End Try
 
     End Sub
@@ -219,6 +220,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
             'Export stock records to Excel
             SaveFileDialog1.Filter = "Excel Files (*.xls*)|*.xls"
@@ -236,7 +238,6 @@ Public Class Form1
                 'Check if file already exists and overwrites, append fails if file/table exists
 
                 If Dir(xlsfile) <> "" Then Kill(xlsfile)
-                Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
 
                 Dim dbcmd75 As OleDb.OleDbCommand
                 dbcmd75 = db.CreateCommand
@@ -256,12 +257,14 @@ Public Class Form1
         Catch ex As Exception
             MsgBox("There was an error saving the file. Error message: " & ex.Message)
         Finally
+            db.Close()
             Cursor.Current = Cursors.Default
         End Try
     End Sub
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
             OpenFileDialog1.Filter = "Excel Files (*.xls*)|*.xls;*.xlsx|All files|*.*"
             OpenFileDialog1.FileName = "LX02"
@@ -272,7 +275,6 @@ Public Class Form1
 
                 'Load selected file into LX02 table
                 Dim myfile As String = OpenFileDialog1.FileName
-                Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
 
                 Dim dbcmd76 As OleDb.OleDbCommand
                 dbcmd76 = db.CreateCommand
@@ -301,6 +303,7 @@ Public Class Form1
         Catch ex As Exception
             MsgBox("There was an error importing the file. Error message: " & ex.Message & ControlChars.NewLine & ControlChars.NewLine & "Check the file layout for correct columns and column names. Use export function to generate a layout template.")
         Finally
+            db.Close()
             Cursor.Current = Cursors.Default
         End Try
     End Sub
@@ -315,8 +318,8 @@ Public Class Form1
     End Sub
 
     Private Sub labelsizeselection(ByVal labelsize As String)
+        Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
-            Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
             Dim dbcmd90 As OleDb.OleDbCommand
             dbcmd90 = db.CreateCommand
             ' The value is concatenated into the SQL. The only callers pass "1", "2" or "3".
@@ -326,6 +329,7 @@ Public Class Form1
             db.Close()
         Catch ex As Exception
             MsgBox("Problem updating label size selection. Error message: " & ex.Message)
+            db.Close()
         End Try
 
 
@@ -419,12 +423,12 @@ Public Class Form1
                     ' MOE=0.05 this gives 384.16, and assigning to a Long stores 384.
                     myrawsize = myz * myz * Pi * (1 - Pi) / (MOE * MOE)
                     ' Finite population correction, which shrinks the size for small stock tables.
-                    ' With 384 and N=1000: 384 / (1 + 383/1000) = 277.66, stored as 278. The N > 0
-                    ' guard keeps the division defined.
-                    samplesize = myrawsize / (1 + (myrawsize - 1) / N)
+                    ' With 384 and N=1000: 384 / (1 + 383/1000) = 277.66, kept with its fraction
+                    ' for the ceiling below. The N > 0 guard keeps the division defined.
+                    Dim correctedsize As Double = myrawsize / (1 + (myrawsize - 1) / N)
                     ' Negating, taking Int and negating back is a ceiling, so a fractional size
-                    ' always rounds up to the next whole record.
-                    samplesize = Math.Round(Int(-1 * samplesize), 0) / -1
+                    ' always rounds up to the next whole record: 277.66 gives 278.
+                    samplesize = Math.Round(Int(-1 * correctedsize), 0) / -1
 
                     ' Oversample is a fraction of the size. At 0.01, 278 + 2.78 = 280.78 is stored
                     ' as 281. TextBox11 text is converted implicitly, so non-numeric text throws
@@ -654,6 +658,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
             'Export scanned records to Excel
             SaveFileDialog1.Filter = "Excel Files (*.xls*)|*.xls"
@@ -669,7 +674,6 @@ Public Class Form1
 
                 'Check if file already exists and overwrites, append fails if file/table exists
                 If Dir(xlsfile) <> "" Then Kill(xlsfile)
-                Dim db As New OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
 
                 Dim dbcmd75 As OleDb.OleDbCommand
                 dbcmd75 = db.CreateCommand
@@ -687,6 +691,7 @@ Public Class Form1
         Catch ex As Exception
             MsgBox("There was an error saving the file. Error message: " & ex.Message)
         Finally
+            db.Close()
             Cursor.Current = Cursors.Default
         End Try
     End Sub
@@ -783,9 +788,9 @@ Public Class Form1
             While dbreader.Read()
                 ' lastbin changes only while bin labels are enabled; with the box unchecked only
                 ' material labels print.
-                If lastbin <> dbreader.Item("storage bin") And CheckBox1.Checked Then
+                If lastbin <> dbreader.Item("storage bin").ToString And CheckBox1.Checked Then
                     PrintBins("WHERE recordid=" & dbreader.Item("RecordID"))
-                    lastbin = dbreader.Item("storage bin")
+                    lastbin = dbreader.Item("storage bin").ToString
                 End If
                 PrintMatl("WHERE recordid=" & dbreader.Item("RecordID"))
             End While

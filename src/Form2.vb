@@ -58,7 +58,9 @@ Public Class Form2
         iRow = e.RowIndex
 
         ' Column 1 is Material and column 2 is Storage Bin, so a double-click copies that value
-        ' into the matching filter box.
+        ' into the matching filter box. A double-click on a column header gives row -1, which
+        ' has no cell to copy.
+        If iRow < 0 Then Exit Sub
         If e.ColumnIndex = 1 Then TextBox1.Text = DataGridView1(iColumn, iRow).Value.ToString
         If e.ColumnIndex = 2 Then TextBox2.Text = DataGridView1(iColumn, iRow).Value.ToString
 

@@ -63,12 +63,11 @@ Public Class Form3
         ' Check whether any row is selected and process the delete as needed
 
         Dim SelectedRowCount As Integer = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Selected)
+        ' We need a connection to delete the rows.
+        Dim connect As New System.Data.OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
 
         Try
             If SelectedRowCount > 0 Then
-
-                ' We need a connection to delete the rows.
-                Dim connect As New System.Data.OleDb.OleDbConnection(My.Settings.MLT_2_beConnectionString)
 
                 ' Prepare command for row removal
                 Dim command As System.Data.OleDb.OleDbCommand = connect.CreateCommand()
@@ -107,6 +106,7 @@ Public Class Form3
         Catch ex As Exception
             MsgBox("Unable to complete delete operation. Error message: " & ex.Message)
         Finally
+            connect.Close()
             System.Windows.Forms.Cursor.Current = Cursors.Default
             ' This runs in Finally, so Form1's counters refresh even when the delete fails or no
             ' rows are selected.

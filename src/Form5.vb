@@ -60,6 +60,7 @@ Public Class Form5
         Catch ex As Exception
             MsgBox("Unable to complete delete operation. Error message: " + ex.Message)
         Finally
+            conn.Close()
             Cursor.Current = Cursors.Default
             ' This runs even when nothing was selected or the delete failed, so the counters are
             ' refreshed every time.

@@ -22,8 +22,8 @@ Public Class Form6_edit_scanned
 
     Private Sub Form6_edit_scanned_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
+        Dim cn As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
-            Dim cn As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
             Dim cmd As OleDbCommand = cn.CreateCommand
             cn.Open()
             cmd.CommandText = "SELECT TOP 1 * FROM Scanned WHERE " & paramstring
@@ -52,6 +52,9 @@ Public Class Form6_edit_scanned
 
         Catch ex As Exception
             MsgBox("An error has occurred. Error message: " & ex.Message)
+            cn.Close()
+            ' Nothing was loaded, so there is nothing to edit or save.
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End Try
 
     End Sub
@@ -115,6 +118,9 @@ Public Class Form6_edit_scanned
 
         Catch ex As Exception
             MsgBox("An error occurred. Error message: " & ex.Message)
+            cn.Close()
+            ' The record was not saved, so the window stays open and does not answer OK.
+            Exit Sub
         End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK

@@ -73,7 +73,8 @@ Public Class Form7_B2F_Reconciliation
         Dim posX As Integer = 100
         Dim posY As Integer = rectTitle.Bottom
 
-        Dim PrintPageWidth As Integer = PrintDocument1.PrinterSettings.DefaultPageSettings.PrintableArea.Width
+        ' The document's own page settings, which Button1 turns to landscape.
+        Dim PrintPageWidth As Integer = PrintDocument1.DefaultPageSettings.PrintableArea.Width
         ' Mono leaves PrintableArea empty; the page's width stands in for it there.
         If PrintPageWidth = 0 Then PrintPageWidth = e.PageBounds.Width
         ' Fits the grid's pixel width into the printable width. Example: a printable width of 1000
@@ -119,7 +120,10 @@ Public Class Form7_B2F_Reconciliation
                     box2.Alignment = StringAlignment.Center
                     e.Graphics.DrawRectangle(Pens.Black, rect2)
                     If cell.Value IsNot Nothing Then
-                        e.Graphics.DrawString(cell.Value.ToString, FindFont(e.Graphics, cell.Value.ToString, cell.Size, Font), Brushes.Black, rect2, box2)
+                        Dim cellFont As Font = FindFont(e.Graphics, cell.Value.ToString, cell.Size, Font)
+                        e.Graphics.DrawString(cell.Value.ToString, cellFont, Brushes.Black, rect2, box2)
+                        ' FindFont makes a font for each cell, unless it falls back to the form's own.
+                        If cellFont IsNot Font Then cellFont.Dispose()
                     End If
                     posX = posX + rect2.Width
                 End If

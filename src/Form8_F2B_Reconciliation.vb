@@ -69,7 +69,8 @@ Public Class Form8_F2B_Reconciliation
         Dim iPosY As Integer = rectTop.Bottom
 
         Dim iDataStart2 As Integer
-        iDataStart2 = CInt(PrintDocument1.PrinterSettings.DefaultPageSettings.PrintableArea.Width())
+        ' The document's own page settings, which Button1 turns to landscape.
+        iDataStart2 = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width())
         ' Mono leaves PrintableArea empty; the page's width stands in for it there.
         If iDataStart2 = 0 Then iDataStart2 = e.PageBounds.Width
 
@@ -130,7 +131,10 @@ Public Class Form8_F2B_Reconciliation
 
                     If Not cell.Value Is Nothing Then
                         'wrap text down into box when printing
-                        e.Graphics.DrawString(cell.Value.ToString(), FindFont(e.Graphics, cell.Value.ToString(), cell.Size, Me.Font), Brushes.Black, rectCell, sfcell)
+                        Dim cellFont As Font = FindFont(e.Graphics, cell.Value.ToString(), cell.Size, Me.Font)
+                        e.Graphics.DrawString(cell.Value.ToString(), cellFont, Brushes.Black, rectCell, sfcell)
+                        ' FindFont makes a font for each cell, unless it falls back to the form's own.
+                        If cellFont IsNot Me.Font Then cellFont.Dispose()
                     End If
 
                     'move the X position ahead by the standard column width 

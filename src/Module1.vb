@@ -18,19 +18,20 @@ Module Module1
             mytruck.Close()
             Return (0)
         Catch
+            mytruck.Close()
             Return (1)
         End Try
     End Function
 
     'returns string of passed parameters padded to specified length.  
-    'If given object is nothing, simply returns the specfied length of spaces.
+    'If given object is nothing, simply returns the specfied length of the pad character.
     '--------------------------------------------------------------
     Public Function PadRight(ByVal intext As Object, ByVal totalLength As Integer, ByVal padCharacter As String) As String
         If IsNothing(intext) Then
-            Return (Space(totalLength))
+            Return (StrDup(totalLength, padCharacter))
         End If
         ' Text already longer than totalLength is returned whole, not truncated.
-        Return intext.toString.PadRight(totalLength)
+        Return intext.toString.PadRight(totalLength, padCharacter)
     End Function
     ''' <summary>
     ''' Inverse of the standard normal CDF, using a rational approximation in three regions that
@@ -43,6 +44,9 @@ Module Module1
                 "Argument must not be negative or greater than 1.",
                 "p")
         End If
+        ' The tails' limits: Log(0) would make both halves of the quotient infinite.
+        If p = 0# Then Return Double.NegativeInfinity
+        If p = 1# Then Return Double.PositiveInfinity
 
         ' Coefficients for rational minimax approximation
         Dim coeffP1() As Double = {

@@ -11,6 +11,8 @@ Module PrintModule
 
 
     Public Sub PrintBins(ByVal printbincriteria As String)
+        'setup connection to access db
+        Dim MLT2_beConnection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
             Dim labelstring As String
             Dim currentbin As String
@@ -18,8 +20,6 @@ Module PrintModule
             Dim yoff As String
             Dim labelsize As String
 
-            'setup connection to access db
-            Dim MLT2_beConnection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
             Dim MLT2_beCommand1 As OleDbCommand = MLT2_beConnection.CreateCommand()
 
 
@@ -128,11 +128,16 @@ Module PrintModule
         Catch
 
             MsgBox("There was an error printing the labels")
+        Finally
+            ' Also reached by Exit Sub on an unknown label size.
+            MLT2_beConnection.Close()
         End Try
     End Sub
 
     Public Sub PrintMatl(ByVal printmatlcriteria As String)
         'sub to print material labels for a specific storage location
+        'setup connection to access db
+        Dim MLT2_beConnection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
         Try
             Dim labelstring As String
             Dim mylabelcode As String
@@ -140,8 +145,6 @@ Module PrintModule
             Dim yoff As Integer
             Dim labelsize As Integer
 
-            'setup connection to access db
-            Dim MLT2_beConnection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
             Dim MLT2_beCommand1 As OleDbCommand = MLT2_beConnection.CreateCommand()
 
 
@@ -306,12 +309,12 @@ Module PrintModule
                     labelstring += "^PQ1,0,1,Y^XZ"
                 ElseIf labelsize = 3 Then
 
-                    '4X8 material printing
+                    '3x5 material printing in portrait mode, on the same label as the 3x5 bin label
                     'start with label format
                     labelstring = "^XA"
                     labelstring += "^MMT"
-                    labelstring += "^PW812"
-                    labelstring += "^LL0406"
+                    labelstring += "^PW609"
+                    labelstring += "^LL01015"
                     labelstring += "^LS0"
 
                     'print WH / Stor Loc
@@ -452,6 +455,9 @@ Module PrintModule
 
         Catch
             MsgBox("There was a problem printing")
+        Finally
+            ' Also reached by Exit Sub on an unknown label size.
+            MLT2_beConnection.Close()
         End Try
     End Sub
 

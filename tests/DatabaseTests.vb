@@ -211,6 +211,9 @@ Public Class ViewStockTests
             TestDb.Run(frm, "DataGridView1_CellContentDoubleClick", frm.DataGridView1, New DataGridViewCellEventArgs(2, row))
             Assert.Equal("B-07", frm.TextBox2.Text)
             Assert.Equal(1, frm.LX02BindingSource.Count)
+            ' Double-clicking the column header (row -1) copies nothing.
+            TestDb.Run(frm, "DataGridView1_CellContentDoubleClick", frm.DataGridView1, New DataGridViewCellEventArgs(1, -1))
+            Assert.Equal("", frm.TextBox1.Text)
         Finally
             frm.Close()
         End Try

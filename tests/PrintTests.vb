@@ -161,6 +161,10 @@ Public Class PrintTests
         Assert.Contains("^FDMAT-1" & T, plain)
         Dim plainAt As List(Of Drawing.Point) = Positions(plain)
         Assert.NotEmpty(plainAt)
+        ' Every field lies within the label's print width (^PW) and length (^LL).
+        Dim width As Integer = CInt(Regex.Match(plain, "\^PW(\d+)").Groups(1).Value)
+        Dim length As Integer = CInt(Regex.Match(plain, "\^LL(\d+)").Groups(1).Value)
+        Assert.All(plainAt, Sub(p) Assert.True(p.X < width AndAlso p.Y < length, p.ToString() & " is off the label"))
         For Each label As String In labels
             Assert.Contains("^FH\^FD" & code & "^FS", label)
             Assert.Equal(plainAt.Select(Function(p) New Drawing.Point(p.X + 10, p.Y - 5)).ToList(), Positions(label))

@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.Drawing.Printing
 Imports MLT2_VB
 
 ''' <summary>
@@ -123,6 +124,21 @@ Public Class ReconciliationTests
         Assert.Equal(7.0, CDbl(two("Available stock")))
         Assert.Equal("05/02/2024 10:05:00", two("LastOfscan_timestamp"))
         Assert.Equal("05/01/2024 09:00:00", table.Select("recordid = 1")(0)("LastOfscan_timestamp"))
+
+        ' Printed on pages that hold one row each, each of the four rows takes one page.
+        frm.Show()
+        Dim pages As Integer = 0
+        Dim page As PrintPageEventArgs
+        Using sheet As New Bitmap(1100, 850)
+            Do
+                Using g As Graphics = Graphics.FromImage(sheet)
+                    page = New PrintPageEventArgs(g, New Rectangle(0, 0, 1100, 1), New Rectangle(0, 0, 1100, 850), New PageSettings())
+                    TestDb.Run(frm, "PrintDocument1_PrintPage", frm, page)
+                End Using
+                pages += 1
+            Loop While page.HasMorePages AndAlso pages < 10
+        End Using
+        Assert.Equal(4, pages)
 
         Dim rows = ShownGrid(frm, frm.DataGridView1)
         Assert.Equal(4, rows.Count)

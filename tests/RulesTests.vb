@@ -23,9 +23,11 @@ Public Class RulesTests
     End Sub
 
     <Fact>
-    Public Sub PadRight_PadsNothingToSpacesAndKeepsLongText()
+    Public Sub PadRight_PadsWithThePadCharacterAndKeepsLongText()
         Assert.Equal("    ", Module1.PadRight(Nothing, 4, " "))
         Assert.Equal("AB   ", Module1.PadRight("AB", 5, " "))
+        Assert.Equal("AB000", Module1.PadRight("AB", 5, "0"))
+        Assert.Equal("000", Module1.PadRight(Nothing, 3, "0"))
         Assert.Equal("ABCDEF", Module1.PadRight("ABCDEF", 3, " "))
     End Sub
 

@@ -46,6 +46,10 @@ Public Class StartTests
             ' 384 by Cochran, 278 after the finite population correction, 281 with 1% oversample.
             Assert.Equal("281", frm.TextBox7.Text)
             Assert.Equal("281", CStr(TestDb.Query("SELECT SampleSize FROM Globals").Rows(0)(0)))
+            ' For 15 records the correction gives 14.47, which the ceiling takes up to 15.
+            frm.TextBox1.Text = "15"
+            TestDb.Run(frm, "updatestatisticalsample")
+            Assert.Equal("15", frm.TextBox7.Text)
             frm.TextBox1.Text = "0"
             TestDb.Run(frm, "updatestatisticalsample")
             Assert.Equal("0", frm.TextBox7.Text)
