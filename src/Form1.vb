@@ -209,7 +209,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not frm2open Then
             Cursor.Current = Cursors.WaitCursor
             Dim myfrm2 As New Form2(Me)

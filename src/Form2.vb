@@ -144,7 +144,7 @@ Public Class Form2
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub Button1_MouseHover(sender As Object, e As EventArgs) Handles Button1.MouseEnter
+    Private Sub Button1_MouseEnter(sender As Object, e As EventArgs) Handles Button1.MouseEnter
         TextBox3.Text = "Prints one material label per row selected. Allows multiple selection."
     End Sub
 
@@ -167,7 +167,7 @@ Public Class Form2
         TextBox3.Text = "Clear material and bin filters and show all records."
     End Sub
 
-    Private Sub TextBox4_MouseHover(sender As Object, e As EventArgs) Handles TextBox4.MouseEnter
+    Private Sub TextBox4_MouseEnter(sender As Object, e As EventArgs) Handles TextBox4.MouseEnter
         TextBox3.Text = "Number of material labels to print. Available only when selecting single record."
     End Sub
 

@@ -75,15 +75,15 @@ Public Class Form3
                 System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
                 ' Iterate through collection of selected rows and remove them.
-                Dim turdyRowView As DataGridViewRow
-                For Each turdyRowView In DataGridView1.SelectedRows
+                Dim selectedRow As DataGridViewRow
+                For Each selectedRow In DataGridView1.SelectedRows
                     command.CommandText = "DELETE from Samples2 WHERE RecordID=?;"
                     ' OleDb binds "?" by position, so the list is cleared to leave exactly one
                     ' parameter for each row.
                     command.Parameters.Clear()
                     ' Cells(0) is the hidden recordid column, so reordering the grid columns would
                     ' change which value is sent as the key.
-                    command.Parameters.AddWithValue("?", turdyRowView.Cells(0).Value)
+                    command.Parameters.AddWithValue("?", selectedRow.Cells(0).Value)
                     command.ExecuteNonQuery()
                 Next
 

@@ -9,7 +9,7 @@ Public Class Form4
 
     'subroutine to close the form if the user clicks on the x in the upper right corner of the window
     'this subroutine gets called on dispose of the form
-    Private Sub Form2_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Form4_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         'set control variable to allow opening of the form again
         Form1.frm4open = False
     End Sub

@@ -68,16 +68,16 @@ Public Class Form8_F2B_Reconciliation
         ' Rows start directly under the title rectangle.
         Dim iPosY As Integer = rectTop.Bottom
 
-        Dim iDataStart2 As Integer
+        Dim iPrintableWidth As Integer
         ' The document's own page settings, which Button1 turns to landscape.
-        iDataStart2 = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width())
+        iPrintableWidth = PrintDocument1.DefaultPageSettings.PrintableArea.Width
         ' Mono leaves PrintableArea empty; the page's width stands in for it there.
-        If iDataStart2 = 0 Then iDataStart2 = e.PageBounds.Width
+        If iPrintableWidth = 0 Then iPrintableWidth = e.PageBounds.Width
 
         ' Only the x axis is scaled, so the grid's screen width fills the printable width, and the
         ' 100 offset is scaled too. For example, 1050 printable over a 1065 grid gives 0.986. Row
         ' heights print unscaled.
-        e.Graphics.ScaleTransform(CSng(iDataStart2 / DataGridView1.Width), 1.0F)
+        e.Graphics.ScaleTransform(CSng(iPrintableWidth / DataGridView1.Width), 1.0F)
 
 
         'header row shows column names, it is optional

@@ -5,8 +5,8 @@ Imports System.Math
 Module Module1
     'appends records to the Samples2 table for use in consolidated report
     Public Function Queueitem(ByVal recordid As String) As Int16
-        Dim mytruck As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
-        Dim writeCommand As OleDbCommand = mytruck.CreateCommand()
+        Dim connection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
+        Dim writeCommand As OleDbCommand = connection.CreateCommand()
 
         Try
             writeCommand.CommandText = "INSERT into Samples2 SELECT qryQueueLX02.* FROM qryQueueLX02 WHERE RecordID=?;"
@@ -15,10 +15,10 @@ Module Module1
             writeCommand.Parameters.AddWithValue("RecordID", CDbl(recordid))
             writeCommand.Connection.Open()
             writeCommand.ExecuteNonQuery()
-            mytruck.Close()
+            connection.Close()
             Return (0)
         Catch
-            mytruck.Close()
+            connection.Close()
             Return (1)
         End Try
     End Function
@@ -137,10 +137,10 @@ Module Module1
         'purpose is to delete all records of LX02_randomizer and add a set of randomized records from LX02
 
 
-        Dim mytruck As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
-        Dim readCommand As OleDbCommand = mytruck.CreateCommand()
+        Dim connection As New OleDbConnection(My.Settings.MLT_2_beConnectionString)
+        Dim readCommand As OleDbCommand = connection.CreateCommand()
         readCommand.Connection.Open()
-        Dim writeCommand As OleDbCommand = mytruck.CreateCommand()
+        Dim writeCommand As OleDbCommand = connection.CreateCommand()
         Dim reader As OleDbDataReader
         Dim RandomNumber As Double
         Dim oRand As New Random
@@ -178,7 +178,7 @@ Module Module1
         Catch
             MsgBox("Unable to perform operation")
         End Try
-        mytruck.Close()
+        connection.Close()
 
     End Sub
 

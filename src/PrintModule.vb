@@ -462,15 +462,12 @@ Module PrintModule
     End Sub
 
     Public Sub SendLabeltoPrinter(ByVal printername As String, ByVal outputstring As String)
-        Dim LabelCommand As String
         Dim fileName As String
         Dim sw As StreamWriter
-        Dim errormessage As String
         'This is the routine to create the Print file of the Label WHAP macro.
         Try
 
-            LabelCommand = "labeljob.txt"
-            fileName = Path.Combine(Application.StartupPath, LabelCommand)
+            fileName = Path.Combine(Application.StartupPath, "labeljob.txt")
             If Dir(fileName) <> "" Then
                 Kill(fileName)
             End If
@@ -481,23 +478,20 @@ Module PrintModule
             RawPrinterHelper.SendFileToPrinter(printername, fileName)
 
         Catch ex As Exception
-            errormessage = ("Error sending data to file. Error message: " & ex.Message)
-            MsgBox(errormessage)
+            MsgBox("Error sending data to file. Error message: " & ex.Message)
             Exit Sub
         End Try
     End Sub
 
     Public Sub SendLabelStringtoPrinter(ByVal printername As String, ByVal outputstring As String)
 
-        Dim errormessage As String
         'This is the routine to create the Print string and send the string to the printer.
         Try
 
             RawPrinterHelper.SendStringToPrinter(printername, outputstring)
 
         Catch ex As Exception
-            errormessage = ("Error sending data to the printer. Error message: " & ex.Message)
-            MsgBox(errormessage)
+            MsgBox("Error sending data to the printer. Error message: " & ex.Message)
             Exit Sub
         End Try
     End Sub
