@@ -453,6 +453,8 @@ Public Class Form1
                 dbcmd90.Parameters.AddWithValue("@Oversample", TextBox11.Text)
                 dbcmd90.ExecuteNonQuery()
                 db.Close()
+                ' The bound boxes show the Globals row, so it is filled again with what was stored.
+                Me.GlobalsTableAdapter.Fill(Me._MLT_2_beDataSet.Globals)
 
             Catch ex1 As ArithmeticException
 

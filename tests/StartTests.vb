@@ -54,6 +54,16 @@ Public Class StartTests
             TestDb.Run(frm, "updatestatisticalsample")
             Assert.Equal("0", frm.TextBox7.Text)
         End Using
+        ' Shown with the sampling tab not yet opened: opening it binds TextBox7 to the Globals row,
+        ' which must hold the size just stored, not the one the start read.
+        Using frm As New Form1()
+            frm.Show()
+            frm.TextBox1.Text = "15"
+            TestDb.Run(frm, "updatestatisticalsample")
+            frm.TabControl1.SelectedTab = frm.TabPage3
+            Application.DoEvents()
+            Assert.Equal("15", frm.TextBox7.Text)
+        End Using
     End Sub
 
 End Class
